@@ -1,0 +1,49 @@
+Partial Class Form1
+    Inherits System.Windows.Forms.Form
+
+    Friend WithEvents Link2ToolStripMenuItem16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Link2ToolStripMenuItem17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Link1ToolStripMenuItem14 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Link1ToolStripMenuItem15 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Link1ToolStripMenuItem16 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PrettyQueenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Link1ToolStripMenuItem21 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DistanceToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Link1ToolStripMenuItem17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DistanceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Link1ToolStripMenuItem18 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents KoyubiNoParadoxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Link1ToolStripMenuItem20 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ToolStripButton9 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents Button5 As System.Windows.Forms.Button
+    Friend WithEvents ToolStripButton10 As System.Windows.Forms.ToolStripButton
+    Friend WithEvents PictureBox1 As System.Windows.Forms.PictureBox
+    Friend WithEvents TextBox1 As System.Windows.Forms.TextBox
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents Timer2 As System.Windows.Forms.Timer
+    Friend WithEvents Button3 As System.Windows.Forms.Button
+    Friend WithEvents TextBox2 As System.Windows.Forms.TextBox
+    Friend WithEvents TextBox3 As System.Windows.Forms.TextBox
+    Friend WithEvents DejavuToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Link1ToolStripMenuItem25 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Link1ToolStripMenuItem24 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ThirdBestToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Link1ToolStripMenuItem23 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Link1ToolStripMenuItem22 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PLAYERToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PremiumLink1ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents MikaNakashimaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents TrueToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PremiumLinkToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents EightToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PremiumLink1ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Link2ToolStripMenuItem24 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Link2ToolStripMenuItem25 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Link2ToolStripMenuItem26 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PremiumLink1ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents YUIToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FromMeToYouToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents PremiumLink1ToolStripMenuItem5 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NamieAmuroToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents FuturePastToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+End Class
