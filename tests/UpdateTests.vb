@@ -12,7 +12,6 @@ Public Class UpdateTests
                            context.Response.ContentLength64 = body.Length
                            context.Response.OutputStream.Write(body, 0, body.Length)
                            context.Response.Close()
-                           server.Stop()
                        End Sub)
         Return "http://127.0.0.1:" & port & "/version.txt"
     End Function
