@@ -254,7 +254,8 @@ Partial Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Any edit to the box, by the user or by code, is replaced with the current media title.
+    ''' Any edit to the box, by the user or by code, is replaced with the current media title, once
+    ''' media is loaded.
     ''' </summary>
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
         Dim check = True
@@ -270,7 +271,7 @@ Partial Public Class Form1
 
         check = True
 
-        If check = True Then
+        If check = True AndAlso AxWindowsMediaPlayer1.currentMedia IsNot Nothing Then
 
 
             ' Control.Text raises TextChanged only when the value actually differs. Writing back

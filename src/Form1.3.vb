@@ -73,9 +73,7 @@ Partial Public Class Form1
         Button1.Location = New Point(414, 91)
         Button2.Location = New Point(414, 119)
         If ToolStripButton5.Visible = False Then
-            Dim NewPictureBox1Visible As Boolean
-            NewPictureBox1Visible = PictureBox1.Visible
-            NewPictureBox1Visible.Equals(False)
+            PictureBox1.Visible = False
 
         End If
 
@@ -324,10 +322,12 @@ Partial Public Class Form1
         TextBox2.Visible = True
         TextBox3.Visible = True
         ' The fields are read from whatever item is playing at the moment of the click. They are
-        ' not refreshed when the track changes.
-        TextBox1.Text = AxWindowsMediaPlayer1.currentMedia.getItemInfo("Title")
-        TextBox2.Text = AxWindowsMediaPlayer1.currentMedia.getItemInfo("Album")
-        TextBox3.Text = AxWindowsMediaPlayer1.currentMedia.getItemInfo("Artist")
+        ' not refreshed when the track changes. Before any media is loaded they stay as they are.
+        If AxWindowsMediaPlayer1.currentMedia IsNot Nothing Then
+            TextBox1.Text = AxWindowsMediaPlayer1.currentMedia.getItemInfo("Title")
+            TextBox2.Text = AxWindowsMediaPlayer1.currentMedia.getItemInfo("Album")
+            TextBox3.Text = AxWindowsMediaPlayer1.currentMedia.getItemInfo("Artist")
+        End If
     End Sub
 
     Private Sub PremiumLink1ToolStripMenuItem2_Click(sender As Object, e As EventArgs) Handles PremiumLink1ToolStripMenuItem2.Click

@@ -31,6 +31,21 @@ Public Class PlayerTests
     End Sub
 
     <Fact>
+    Public Sub Before_any_media_the_info_button_and_the_title_box_keep_their_text_and_then_show_the_title()
+        Using program As New Program()
+            ' Button3 is hidden, so its click is raised as a real one would be.
+            program.Run(Sub() GetType(Control).GetMethod("OnClick", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
+                                  .Invoke(My.Forms.Form1.Button3, New Object() {EventArgs.Empty}))
+            program.Run(Sub() My.Forms.Form1.TextBox1.Text = "typed")
+            Assert.Equal("typed", program.Run(Function() My.Forms.Form1.TextBox1.Text))
+
+            program.Run(Sub() My.Forms.Form1.Link1ToolStripMenuItem.PerformClick())
+            program.Run(Sub() My.Forms.Form1.TextBox1.Text = "typed")
+            Assert.Equal("Immortal Technique - 3rd World [PS]", program.Run(Function() My.Forms.Form1.TextBox1.Text))
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub Full_view_fills_the_window_and_no_screen_brings_the_player_back()
         Using program As New Program()
             program.Run(Sub() My.Forms.Form1.ToolStripButton2.PerformClick())
