@@ -17,7 +17,7 @@ Partial Class Form1
     Friend WithEvents Link1ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Link2ToolStripMenuItem2 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DiabolicalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents KToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LiarAndAThiefToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Link1ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Link2ToolStripMenuItem3 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents VinniePazToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
@@ -34,12 +34,12 @@ Partial Class Form1
     Friend WithEvents VisionsOfGandhiToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Link1ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Link2ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem12 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem13 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents DaCircleToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents The360DealToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem14 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem15 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents HazeToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents OnceUponATimeInLondonToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem10 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripMenuItem11 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MohammedYahyaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -131,19 +131,19 @@ Partial Public Class Form1
     ''' The Link2 names here are served by Link1 items through their Handles clauses. Rename or
     ''' rewire by the clause, not by the method name.
     ''' </summary>
-    Private Sub Link2ToolStripMenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Link1ToolStripMenuItem21.Click
+    Private Sub Link2ToolStripMenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Link2ToolStripMenuItem27.Click
         AxWindowsMediaPlayer1.URL = "http://www.upload-mp3.com/files/291762_hztxf/Zwei_-_Pretty_Queen.m3u"
     End Sub
 
-    Private Sub Link2ToolStripMenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Link1ToolStripMenuItem17.Click
+    Private Sub Link2ToolStripMenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Link2ToolStripMenuItem28.Click
         AxWindowsMediaPlayer1.URL = "http://www.upload-mp3.com/files/291763_ytjvc/Zwei_-_Z_%28Zeta%29.m3u"
     End Sub
 
-    Private Sub Link2ToolStripMenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Link1ToolStripMenuItem18.Click
+    Private Sub Link2ToolStripMenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Link2ToolStripMenuItem29.Click
         AxWindowsMediaPlayer1.URL = "http://www.upload-mp3.com/files/291760_dicco/Zwei_-_Distance.m3u"
     End Sub
 
-    Private Sub Link2ToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Link1ToolStripMenuItem20.Click
+    Private Sub Link2ToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Link2ToolStripMenuItem30.Click
         AxWindowsMediaPlayer1.URL = "http://www.upload-mp3.com/files/291761_1oxun/Zwei_-_Koyubi_No_Paradox.m3u"
     End Sub
 

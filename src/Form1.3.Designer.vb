@@ -27,7 +27,7 @@ Partial Class Form1
     Friend WithEvents PictureBox4 As System.Windows.Forms.PictureBox
     Friend WithEvents ToolStripButton7 As System.Windows.Forms.ToolStripButton
     Friend WithEvents ToolStripButton8 As System.Windows.Forms.ToolStripButton
-    Friend WithEvents ASongForXXToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents NothingFromNothingToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ASongForXXToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents LoveppearsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DutyToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
@@ -40,7 +40,7 @@ Partial Class Form1
     Friend WithEvents ACompleteAllSinglesToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents RockNRollCircusToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents CrossroadsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents MyStoryToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents LoveSongsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents BinLadenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PremiumLink1ToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents NextLevelToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

@@ -444,7 +444,7 @@ Partial Public Class Form1
         AxWindowsMediaPlayer1.URL = "http://k002.kiwi6.com/hotlink/pe2i29u5g5/haze_once_upon_a_time_in_london_fd.m3u"
     End Sub
 
-    Private Sub Link1ToolStripMenuItem22_Click(sender As Object, e As EventArgs) Handles Link1ToolStripMenuItem22.Click
+    Private Sub Link1ToolStripMenuItem22_Click(sender As Object, e As EventArgs) Handles Link2ToolStripMenuItem31.Click
         AxWindowsMediaPlayer1.URL = "http://k002.kiwi6.com/hotlink/91gri3dvg9/gackt_tsuki_no_uta_um.m3u"
     End Sub
 

@@ -7,13 +7,13 @@ Partial Class Form1
     Friend WithEvents Link1ToolStripMenuItem15 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Link1ToolStripMenuItem16 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PrettyQueenToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Link1ToolStripMenuItem21 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents DistanceToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Link1ToolStripMenuItem17 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Link2ToolStripMenuItem27 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents ZetaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Link2ToolStripMenuItem28 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents DistanceToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Link1ToolStripMenuItem18 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Link2ToolStripMenuItem29 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents KoyubiNoParadoxToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Link1ToolStripMenuItem20 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Link2ToolStripMenuItem30 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ToolStripButton9 As System.Windows.Forms.ToolStripButton
     Friend WithEvents Button5 As System.Windows.Forms.Button
     Friend WithEvents ToolStripButton10 As System.Windows.Forms.ToolStripButton
@@ -29,7 +29,7 @@ Partial Class Form1
     Friend WithEvents Link1ToolStripMenuItem24 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ThirdBestToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Link1ToolStripMenuItem23 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Link1ToolStripMenuItem22 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents Link2ToolStripMenuItem31 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PLAYERToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PremiumLink1ToolStripMenuItem1 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents MikaNakashimaToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem

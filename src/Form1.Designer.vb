@@ -25,7 +25,7 @@ Partial Class Form1
         Me.BinLadenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PremiumLink1ToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DiabolicalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.KToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LiarAndAThiefToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Link1ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Link2ToolStripMenuItem3 = New System.Windows.Forms.ToolStripMenuItem()
         Me.VinniePazToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
@@ -42,12 +42,12 @@ Partial Class Form1
         Me.VisionsOfGandhiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Link1ToolStripMenuItem12 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Link2ToolStripMenuItem12 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem12 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem13 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.DaCircleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.The360DealToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem14 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem15 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem8 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ToolStripMenuItem9 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.HazeToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.OnceUponATimeInLondonToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem10 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripMenuItem11 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MohammedYahyaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -68,13 +68,13 @@ Partial Class Form1
         Me.Link1ToolStripMenuItem19 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Link2ToolStripMenuItem19 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ReflectionEternalToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.Link1ToolStripMenuItem7 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.RevolutionsPerMinuteToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Link1ToolStripMenuItem8 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Link2ToolStripMenuItem8 = New System.Windows.Forms.ToolStripMenuItem()
         Me.CustomLinkToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ToolStripDropDownButton2 = New System.Windows.Forms.ToolStripDropDownButton()
         Me.AyumiHamasakiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
-        Me.MyStoryToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.LoveSongsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Link1ToolStripMenuItem16 = New System.Windows.Forms.ToolStripMenuItem()
         Me.Link2ToolStripMenuItem17 = New System.Windows.Forms.ToolStripMenuItem()
         Me.CrossroadsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
@@ -107,7 +107,7 @@ Partial Class Form1
         Me.DutyToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.LoveppearsToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.ASongForXXToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.ASongForXXToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.NothingFromNothingToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.KodaKumiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.DejavuToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Link1ToolStripMenuItem25 = New System.Windows.Forms.ToolStripMenuItem()
@@ -129,16 +129,16 @@ Partial Class Form1
         Me.ZweiToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.KoyubiNoParadoxToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Link1ToolStripMenuItem28 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.Link1ToolStripMenuItem20 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Link2ToolStripMenuItem30 = New System.Windows.Forms.ToolStripMenuItem()
         Me.DistanceToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Link1ToolStripMenuItem29 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.Link1ToolStripMenuItem18 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.DistanceToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Link2ToolStripMenuItem29 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.ZetaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Link1ToolStripMenuItem27 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.Link1ToolStripMenuItem17 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Link2ToolStripMenuItem28 = New System.Windows.Forms.ToolStripMenuItem()
         Me.PrettyQueenToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Link1ToolStripMenuItem26 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.Link1ToolStripMenuItem21 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Link2ToolStripMenuItem27 = New System.Windows.Forms.ToolStripMenuItem()
         Me.CapsuleToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PLAYERToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PremiumLink1ToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
@@ -147,7 +147,7 @@ Partial Class Form1
         Me.GacktToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.CrescentToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.Link1ToolStripMenuItem13 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.Link1ToolStripMenuItem22 = New System.Windows.Forms.ToolStripMenuItem()
+        Me.Link2ToolStripMenuItem31 = New System.Windows.Forms.ToolStripMenuItem()
         Me.MikaNakashimaToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.TrueToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
         Me.PremiumLinkToolStripMenuItem1 = New System.Windows.Forms.ToolStripMenuItem()
@@ -156,7 +156,7 @@ Partial Class Form1
         Me.PremiumLink1ToolStripMenuItem6 = New System.Windows.Forms.ToolStripMenuItem()
         Me.ILovedYesterdayToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PremiumLink1ToolStripMenuItem8 = New System.Windows.Forms.ToolStripMenuItem()
-        Me.TomorrowsWayToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
+        Me.CantBuyMyLoveToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PremiumLink1ToolStripMenuItem7 = New System.Windows.Forms.ToolStripMenuItem()
         Me.FromMeToYouToolStripMenuItem = New System.Windows.Forms.ToolStripMenuItem()
         Me.PremiumLink1ToolStripMenuItem5 = New System.Windows.Forms.ToolStripMenuItem()
@@ -249,7 +249,7 @@ Partial Class Form1
         Me.ToolStripDropDownButton1.BackgroundImage = CType(resources.GetObject("ToolStripDropDownButton1.BackgroundImage"), System.Drawing.Image)
         Me.ToolStripDropDownButton1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
         Me.ToolStripDropDownButton1.DisplayStyle = System.Windows.Forms.ToolStripItemDisplayStyle.Image
-        Me.ToolStripDropDownButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ImmortalTechniueToolStripMenuItem, Me.DiabolicalToolStripMenuItem, Me.VinniePazToolStripMenuItem1, Me.JediMindTricksToolStripMenuItem1, Me.ToolStripMenuItem12, Me.ToolStripMenuItem8, Me.MohammedYahyaToolStripMenuItem, Me.TalibKweliToolStripMenuItem, Me.AkirToolStripMenuItem, Me.ReflectionEternalToolStripMenuItem, Me.CustomLinkToolStripMenuItem})
+        Me.ToolStripDropDownButton1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ImmortalTechniueToolStripMenuItem, Me.DiabolicalToolStripMenuItem, Me.VinniePazToolStripMenuItem1, Me.JediMindTricksToolStripMenuItem1, Me.DaCircleToolStripMenuItem, Me.HazeToolStripMenuItem, Me.MohammedYahyaToolStripMenuItem, Me.TalibKweliToolStripMenuItem, Me.AkirToolStripMenuItem, Me.ReflectionEternalToolStripMenuItem, Me.CustomLinkToolStripMenuItem})
         Me.ToolStripDropDownButton1.Font = New System.Drawing.Font("SF Distant Galaxy Alternate", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ToolStripDropDownButton1.ForeColor = System.Drawing.Color.Crimson
         Me.ToolStripDropDownButton1.ImageAlign = System.Drawing.ContentAlignment.TopLeft
@@ -355,21 +355,21 @@ Partial Class Form1
         'DiabolicalToolStripMenuItem
         '
         Me.DiabolicalToolStripMenuItem.BackColor = System.Drawing.Color.Black
-        Me.DiabolicalToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.KToolStripMenuItem})
+        Me.DiabolicalToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LiarAndAThiefToolStripMenuItem})
         Me.DiabolicalToolStripMenuItem.Font = New System.Drawing.Font("SF Distant Galaxy", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.DiabolicalToolStripMenuItem.ForeColor = System.Drawing.Color.Yellow
         Me.DiabolicalToolStripMenuItem.Name = "DiabolicalToolStripMenuItem"
         Me.DiabolicalToolStripMenuItem.Size = New System.Drawing.Size(212, 22)
         Me.DiabolicalToolStripMenuItem.Text = "Diabolic"
         '
-        'KToolStripMenuItem
+        'LiarAndAThiefToolStripMenuItem
         '
-        Me.KToolStripMenuItem.BackColor = System.Drawing.SystemColors.ControlText
-        Me.KToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Link1ToolStripMenuItem3, Me.Link2ToolStripMenuItem3})
-        Me.KToolStripMenuItem.ForeColor = System.Drawing.Color.Yellow
-        Me.KToolStripMenuItem.Name = "KToolStripMenuItem"
-        Me.KToolStripMenuItem.Size = New System.Drawing.Size(185, 22)
-        Me.KToolStripMenuItem.Text = "Liar And A Thief"
+        Me.LiarAndAThiefToolStripMenuItem.BackColor = System.Drawing.SystemColors.ControlText
+        Me.LiarAndAThiefToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Link1ToolStripMenuItem3, Me.Link2ToolStripMenuItem3})
+        Me.LiarAndAThiefToolStripMenuItem.ForeColor = System.Drawing.Color.Yellow
+        Me.LiarAndAThiefToolStripMenuItem.Name = "LiarAndAThiefToolStripMenuItem"
+        Me.LiarAndAThiefToolStripMenuItem.Size = New System.Drawing.Size(185, 22)
+        Me.LiarAndAThiefToolStripMenuItem.Text = "Liar And A Thief"
         '
         'Link1ToolStripMenuItem3
         '
@@ -487,24 +487,24 @@ Partial Class Form1
         Me.Link2ToolStripMenuItem12.Size = New System.Drawing.Size(110, 22)
         Me.Link2ToolStripMenuItem12.Text = "Link2"
         '
-        'ToolStripMenuItem12
+        'DaCircleToolStripMenuItem
         '
-        Me.ToolStripMenuItem12.BackColor = System.Drawing.Color.Black
-        Me.ToolStripMenuItem12.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem13})
-        Me.ToolStripMenuItem12.Font = New System.Drawing.Font("SF Distant Galaxy", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ToolStripMenuItem12.ForeColor = System.Drawing.Color.Yellow
-        Me.ToolStripMenuItem12.Name = "ToolStripMenuItem12"
-        Me.ToolStripMenuItem12.Size = New System.Drawing.Size(212, 22)
-        Me.ToolStripMenuItem12.Text = "Da Circle"
+        Me.DaCircleToolStripMenuItem.BackColor = System.Drawing.Color.Black
+        Me.DaCircleToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.The360DealToolStripMenuItem})
+        Me.DaCircleToolStripMenuItem.Font = New System.Drawing.Font("SF Distant Galaxy", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DaCircleToolStripMenuItem.ForeColor = System.Drawing.Color.Yellow
+        Me.DaCircleToolStripMenuItem.Name = "DaCircleToolStripMenuItem"
+        Me.DaCircleToolStripMenuItem.Size = New System.Drawing.Size(212, 22)
+        Me.DaCircleToolStripMenuItem.Text = "Da Circle"
         '
-        'ToolStripMenuItem13
+        'The360DealToolStripMenuItem
         '
-        Me.ToolStripMenuItem13.BackColor = System.Drawing.SystemColors.ControlText
-        Me.ToolStripMenuItem13.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem14, Me.ToolStripMenuItem15})
-        Me.ToolStripMenuItem13.ForeColor = System.Drawing.Color.Yellow
-        Me.ToolStripMenuItem13.Name = "ToolStripMenuItem13"
-        Me.ToolStripMenuItem13.Size = New System.Drawing.Size(164, 22)
-        Me.ToolStripMenuItem13.Text = "The 360 Deal"
+        Me.The360DealToolStripMenuItem.BackColor = System.Drawing.SystemColors.ControlText
+        Me.The360DealToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem14, Me.ToolStripMenuItem15})
+        Me.The360DealToolStripMenuItem.ForeColor = System.Drawing.Color.Yellow
+        Me.The360DealToolStripMenuItem.Name = "The360DealToolStripMenuItem"
+        Me.The360DealToolStripMenuItem.Size = New System.Drawing.Size(164, 22)
+        Me.The360DealToolStripMenuItem.Text = "The 360 Deal"
         '
         'ToolStripMenuItem14
         '
@@ -518,24 +518,24 @@ Partial Class Form1
         Me.ToolStripMenuItem15.Size = New System.Drawing.Size(110, 22)
         Me.ToolStripMenuItem15.Text = "Link2"
         '
-        'ToolStripMenuItem8
+        'HazeToolStripMenuItem
         '
-        Me.ToolStripMenuItem8.BackColor = System.Drawing.Color.Black
-        Me.ToolStripMenuItem8.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem9})
-        Me.ToolStripMenuItem8.Font = New System.Drawing.Font("SF Distant Galaxy", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.ToolStripMenuItem8.ForeColor = System.Drawing.Color.Yellow
-        Me.ToolStripMenuItem8.Name = "ToolStripMenuItem8"
-        Me.ToolStripMenuItem8.Size = New System.Drawing.Size(212, 22)
-        Me.ToolStripMenuItem8.Text = "Haze"
+        Me.HazeToolStripMenuItem.BackColor = System.Drawing.Color.Black
+        Me.HazeToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.OnceUponATimeInLondonToolStripMenuItem})
+        Me.HazeToolStripMenuItem.Font = New System.Drawing.Font("SF Distant Galaxy", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.HazeToolStripMenuItem.ForeColor = System.Drawing.Color.Yellow
+        Me.HazeToolStripMenuItem.Name = "HazeToolStripMenuItem"
+        Me.HazeToolStripMenuItem.Size = New System.Drawing.Size(212, 22)
+        Me.HazeToolStripMenuItem.Text = "Haze"
         '
-        'ToolStripMenuItem9
+        'OnceUponATimeInLondonToolStripMenuItem
         '
-        Me.ToolStripMenuItem9.BackColor = System.Drawing.SystemColors.ControlText
-        Me.ToolStripMenuItem9.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem10, Me.ToolStripMenuItem11})
-        Me.ToolStripMenuItem9.ForeColor = System.Drawing.Color.Yellow
-        Me.ToolStripMenuItem9.Name = "ToolStripMenuItem9"
-        Me.ToolStripMenuItem9.Size = New System.Drawing.Size(254, 22)
-        Me.ToolStripMenuItem9.Text = "Once Upon A Time In London"
+        Me.OnceUponATimeInLondonToolStripMenuItem.BackColor = System.Drawing.SystemColors.ControlText
+        Me.OnceUponATimeInLondonToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.ToolStripMenuItem10, Me.ToolStripMenuItem11})
+        Me.OnceUponATimeInLondonToolStripMenuItem.ForeColor = System.Drawing.Color.Yellow
+        Me.OnceUponATimeInLondonToolStripMenuItem.Name = "OnceUponATimeInLondonToolStripMenuItem"
+        Me.OnceUponATimeInLondonToolStripMenuItem.Size = New System.Drawing.Size(254, 22)
+        Me.OnceUponATimeInLondonToolStripMenuItem.Text = "Once Upon A Time In London"
         '
         'ToolStripMenuItem10
         '
@@ -682,22 +682,22 @@ Partial Class Form1
         'ReflectionEternalToolStripMenuItem
         '
         Me.ReflectionEternalToolStripMenuItem.BackColor = System.Drawing.SystemColors.ControlText
-        Me.ReflectionEternalToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Link1ToolStripMenuItem7})
+        Me.ReflectionEternalToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.RevolutionsPerMinuteToolStripMenuItem})
         Me.ReflectionEternalToolStripMenuItem.Font = New System.Drawing.Font("SF Distant Galaxy", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.ReflectionEternalToolStripMenuItem.ForeColor = System.Drawing.Color.Yellow
         Me.ReflectionEternalToolStripMenuItem.Name = "ReflectionEternalToolStripMenuItem"
         Me.ReflectionEternalToolStripMenuItem.Size = New System.Drawing.Size(212, 22)
         Me.ReflectionEternalToolStripMenuItem.Text = "Reflection Eternal"
         '
-        'Link1ToolStripMenuItem7
+        'RevolutionsPerMinuteToolStripMenuItem
         '
-        Me.Link1ToolStripMenuItem7.BackColor = System.Drawing.SystemColors.ControlText
-        Me.Link1ToolStripMenuItem7.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Link1ToolStripMenuItem8, Me.Link2ToolStripMenuItem8})
-        Me.Link1ToolStripMenuItem7.Font = New System.Drawing.Font("SF Distant Galaxy", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.Link1ToolStripMenuItem7.ForeColor = System.Drawing.Color.Yellow
-        Me.Link1ToolStripMenuItem7.Name = "Link1ToolStripMenuItem7"
-        Me.Link1ToolStripMenuItem7.Size = New System.Drawing.Size(237, 22)
-        Me.Link1ToolStripMenuItem7.Text = "Revolutions Per Minute"
+        Me.RevolutionsPerMinuteToolStripMenuItem.BackColor = System.Drawing.SystemColors.ControlText
+        Me.RevolutionsPerMinuteToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Link1ToolStripMenuItem8, Me.Link2ToolStripMenuItem8})
+        Me.RevolutionsPerMinuteToolStripMenuItem.Font = New System.Drawing.Font("SF Distant Galaxy", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.RevolutionsPerMinuteToolStripMenuItem.ForeColor = System.Drawing.Color.Yellow
+        Me.RevolutionsPerMinuteToolStripMenuItem.Name = "RevolutionsPerMinuteToolStripMenuItem"
+        Me.RevolutionsPerMinuteToolStripMenuItem.Size = New System.Drawing.Size(237, 22)
+        Me.RevolutionsPerMinuteToolStripMenuItem.Text = "Revolutions Per Minute"
         '
         'Link1ToolStripMenuItem8
         '
@@ -746,20 +746,20 @@ Partial Class Form1
         'AyumiHamasakiToolStripMenuItem
         '
         Me.AyumiHamasakiToolStripMenuItem.BackColor = System.Drawing.Color.Black
-        Me.AyumiHamasakiToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.MyStoryToolStripMenuItem1, Me.CrossroadsToolStripMenuItem, Me.RockNRollCircusToolStripMenuItem, Me.NextLevelToolStripMenuItem, Me.ACompleteAllSinglesToolStripMenuItem, Me.GuityToolStripMenuItem, Me.SecretToolStripMenuItem, Me.MissunderstoodToolStripMenuItem, Me.MyStoryToolStripMenuItem, Me.RainbowToolStripMenuItem, Me.IAmToolStripMenuItem, Me.DutyToolStripMenuItem, Me.LoveppearsToolStripMenuItem, Me.ASongForXXToolStripMenuItem1, Me.ASongForXXToolStripMenuItem})
+        Me.AyumiHamasakiToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.LoveSongsToolStripMenuItem, Me.CrossroadsToolStripMenuItem, Me.RockNRollCircusToolStripMenuItem, Me.NextLevelToolStripMenuItem, Me.ACompleteAllSinglesToolStripMenuItem, Me.GuityToolStripMenuItem, Me.SecretToolStripMenuItem, Me.MissunderstoodToolStripMenuItem, Me.MyStoryToolStripMenuItem, Me.RainbowToolStripMenuItem, Me.IAmToolStripMenuItem, Me.DutyToolStripMenuItem, Me.LoveppearsToolStripMenuItem, Me.ASongForXXToolStripMenuItem1, Me.NothingFromNothingToolStripMenuItem})
         Me.AyumiHamasakiToolStripMenuItem.ForeColor = System.Drawing.Color.Pink
         Me.AyumiHamasakiToolStripMenuItem.Name = "AyumiHamasakiToolStripMenuItem"
         Me.AyumiHamasakiToolStripMenuItem.Size = New System.Drawing.Size(196, 22)
         Me.AyumiHamasakiToolStripMenuItem.Text = "Ayumi Hamasaki"
         '
-        'MyStoryToolStripMenuItem1
+        'LoveSongsToolStripMenuItem
         '
-        Me.MyStoryToolStripMenuItem1.BackColor = System.Drawing.Color.Black
-        Me.MyStoryToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Link1ToolStripMenuItem16, Me.Link2ToolStripMenuItem17})
-        Me.MyStoryToolStripMenuItem1.ForeColor = System.Drawing.Color.Pink
-        Me.MyStoryToolStripMenuItem1.Name = "MyStoryToolStripMenuItem1"
-        Me.MyStoryToolStripMenuItem1.Size = New System.Drawing.Size(259, 22)
-        Me.MyStoryToolStripMenuItem1.Text = "Love Songs"
+        Me.LoveSongsToolStripMenuItem.BackColor = System.Drawing.Color.Black
+        Me.LoveSongsToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Link1ToolStripMenuItem16, Me.Link2ToolStripMenuItem17})
+        Me.LoveSongsToolStripMenuItem.ForeColor = System.Drawing.Color.Pink
+        Me.LoveSongsToolStripMenuItem.Name = "LoveSongsToolStripMenuItem"
+        Me.LoveSongsToolStripMenuItem.Size = New System.Drawing.Size(259, 22)
+        Me.LoveSongsToolStripMenuItem.Text = "Love Songs"
         '
         'Link1ToolStripMenuItem16
         '
@@ -1004,14 +1004,14 @@ Partial Class Form1
         Me.ASongForXXToolStripMenuItem1.Size = New System.Drawing.Size(259, 22)
         Me.ASongForXXToolStripMenuItem1.Text = "A Song For XX*"
         '
-        'ASongForXXToolStripMenuItem
+        'NothingFromNothingToolStripMenuItem
         '
-        Me.ASongForXXToolStripMenuItem.BackColor = System.Drawing.Color.Black
-        Me.ASongForXXToolStripMenuItem.Enabled = False
-        Me.ASongForXXToolStripMenuItem.ForeColor = System.Drawing.Color.Pink
-        Me.ASongForXXToolStripMenuItem.Name = "ASongForXXToolStripMenuItem"
-        Me.ASongForXXToolStripMenuItem.Size = New System.Drawing.Size(259, 22)
-        Me.ASongForXXToolStripMenuItem.Text = "Nothing From Nothing*"
+        Me.NothingFromNothingToolStripMenuItem.BackColor = System.Drawing.Color.Black
+        Me.NothingFromNothingToolStripMenuItem.Enabled = False
+        Me.NothingFromNothingToolStripMenuItem.ForeColor = System.Drawing.Color.Pink
+        Me.NothingFromNothingToolStripMenuItem.Name = "NothingFromNothingToolStripMenuItem"
+        Me.NothingFromNothingToolStripMenuItem.Size = New System.Drawing.Size(259, 22)
+        Me.NothingFromNothingToolStripMenuItem.Text = "Nothing From Nothing*"
         '
         'KodaKumiToolStripMenuItem
         '
@@ -1151,7 +1151,7 @@ Partial Class Form1
         'ZweiToolStripMenuItem
         '
         Me.ZweiToolStripMenuItem.BackColor = System.Drawing.Color.Black
-        Me.ZweiToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.KoyubiNoParadoxToolStripMenuItem, Me.DistanceToolStripMenuItem, Me.DistanceToolStripMenuItem1, Me.PrettyQueenToolStripMenuItem})
+        Me.ZweiToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.KoyubiNoParadoxToolStripMenuItem, Me.DistanceToolStripMenuItem, Me.ZetaToolStripMenuItem, Me.PrettyQueenToolStripMenuItem})
         Me.ZweiToolStripMenuItem.ForeColor = System.Drawing.Color.Pink
         Me.ZweiToolStripMenuItem.Name = "ZweiToolStripMenuItem"
         Me.ZweiToolStripMenuItem.Size = New System.Drawing.Size(196, 22)
@@ -1160,7 +1160,7 @@ Partial Class Form1
         'KoyubiNoParadoxToolStripMenuItem
         '
         Me.KoyubiNoParadoxToolStripMenuItem.BackColor = System.Drawing.Color.Black
-        Me.KoyubiNoParadoxToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Link1ToolStripMenuItem28, Me.Link1ToolStripMenuItem20})
+        Me.KoyubiNoParadoxToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Link1ToolStripMenuItem28, Me.Link2ToolStripMenuItem30})
         Me.KoyubiNoParadoxToolStripMenuItem.ForeColor = System.Drawing.Color.Pink
         Me.KoyubiNoParadoxToolStripMenuItem.Name = "KoyubiNoParadoxToolStripMenuItem"
         Me.KoyubiNoParadoxToolStripMenuItem.Size = New System.Drawing.Size(223, 22)
@@ -1174,16 +1174,16 @@ Partial Class Form1
         Me.Link1ToolStripMenuItem28.Size = New System.Drawing.Size(116, 22)
         Me.Link1ToolStripMenuItem28.Text = "Link1"
         '
-        'Link1ToolStripMenuItem20
+        'Link2ToolStripMenuItem30
         '
-        Me.Link1ToolStripMenuItem20.Name = "Link1ToolStripMenuItem20"
-        Me.Link1ToolStripMenuItem20.Size = New System.Drawing.Size(116, 22)
-        Me.Link1ToolStripMenuItem20.Text = "Link2"
+        Me.Link2ToolStripMenuItem30.Name = "Link2ToolStripMenuItem30"
+        Me.Link2ToolStripMenuItem30.Size = New System.Drawing.Size(116, 22)
+        Me.Link2ToolStripMenuItem30.Text = "Link2"
         '
         'DistanceToolStripMenuItem
         '
         Me.DistanceToolStripMenuItem.BackColor = System.Drawing.Color.Black
-        Me.DistanceToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Link1ToolStripMenuItem29, Me.Link1ToolStripMenuItem18})
+        Me.DistanceToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Link1ToolStripMenuItem29, Me.Link2ToolStripMenuItem29})
         Me.DistanceToolStripMenuItem.ForeColor = System.Drawing.Color.Pink
         Me.DistanceToolStripMenuItem.Name = "DistanceToolStripMenuItem"
         Me.DistanceToolStripMenuItem.Size = New System.Drawing.Size(223, 22)
@@ -1197,20 +1197,20 @@ Partial Class Form1
         Me.Link1ToolStripMenuItem29.Size = New System.Drawing.Size(116, 22)
         Me.Link1ToolStripMenuItem29.Text = "Link1"
         '
-        'Link1ToolStripMenuItem18
+        'Link2ToolStripMenuItem29
         '
-        Me.Link1ToolStripMenuItem18.Name = "Link1ToolStripMenuItem18"
-        Me.Link1ToolStripMenuItem18.Size = New System.Drawing.Size(116, 22)
-        Me.Link1ToolStripMenuItem18.Text = "Link2"
+        Me.Link2ToolStripMenuItem29.Name = "Link2ToolStripMenuItem29"
+        Me.Link2ToolStripMenuItem29.Size = New System.Drawing.Size(116, 22)
+        Me.Link2ToolStripMenuItem29.Text = "Link2"
         '
-        'DistanceToolStripMenuItem1
+        'ZetaToolStripMenuItem
         '
-        Me.DistanceToolStripMenuItem1.BackColor = System.Drawing.Color.Black
-        Me.DistanceToolStripMenuItem1.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Link1ToolStripMenuItem27, Me.Link1ToolStripMenuItem17})
-        Me.DistanceToolStripMenuItem1.ForeColor = System.Drawing.Color.Pink
-        Me.DistanceToolStripMenuItem1.Name = "DistanceToolStripMenuItem1"
-        Me.DistanceToolStripMenuItem1.Size = New System.Drawing.Size(223, 22)
-        Me.DistanceToolStripMenuItem1.Text = "Zeta"
+        Me.ZetaToolStripMenuItem.BackColor = System.Drawing.Color.Black
+        Me.ZetaToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Link1ToolStripMenuItem27, Me.Link2ToolStripMenuItem28})
+        Me.ZetaToolStripMenuItem.ForeColor = System.Drawing.Color.Pink
+        Me.ZetaToolStripMenuItem.Name = "ZetaToolStripMenuItem"
+        Me.ZetaToolStripMenuItem.Size = New System.Drawing.Size(223, 22)
+        Me.ZetaToolStripMenuItem.Text = "Zeta"
         '
         'Link1ToolStripMenuItem27
         '
@@ -1220,16 +1220,16 @@ Partial Class Form1
         Me.Link1ToolStripMenuItem27.Size = New System.Drawing.Size(116, 22)
         Me.Link1ToolStripMenuItem27.Text = "Link1"
         '
-        'Link1ToolStripMenuItem17
+        'Link2ToolStripMenuItem28
         '
-        Me.Link1ToolStripMenuItem17.Name = "Link1ToolStripMenuItem17"
-        Me.Link1ToolStripMenuItem17.Size = New System.Drawing.Size(116, 22)
-        Me.Link1ToolStripMenuItem17.Text = "Link2"
+        Me.Link2ToolStripMenuItem28.Name = "Link2ToolStripMenuItem28"
+        Me.Link2ToolStripMenuItem28.Size = New System.Drawing.Size(116, 22)
+        Me.Link2ToolStripMenuItem28.Text = "Link2"
         '
         'PrettyQueenToolStripMenuItem
         '
         Me.PrettyQueenToolStripMenuItem.BackColor = System.Drawing.Color.Black
-        Me.PrettyQueenToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Link1ToolStripMenuItem26, Me.Link1ToolStripMenuItem21})
+        Me.PrettyQueenToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Link1ToolStripMenuItem26, Me.Link2ToolStripMenuItem27})
         Me.PrettyQueenToolStripMenuItem.ForeColor = System.Drawing.Color.Pink
         Me.PrettyQueenToolStripMenuItem.Name = "PrettyQueenToolStripMenuItem"
         Me.PrettyQueenToolStripMenuItem.Size = New System.Drawing.Size(223, 22)
@@ -1243,11 +1243,11 @@ Partial Class Form1
         Me.Link1ToolStripMenuItem26.Size = New System.Drawing.Size(116, 22)
         Me.Link1ToolStripMenuItem26.Text = "Link1"
         '
-        'Link1ToolStripMenuItem21
+        'Link2ToolStripMenuItem27
         '
-        Me.Link1ToolStripMenuItem21.Name = "Link1ToolStripMenuItem21"
-        Me.Link1ToolStripMenuItem21.Size = New System.Drawing.Size(116, 22)
-        Me.Link1ToolStripMenuItem21.Text = "Link2"
+        Me.Link2ToolStripMenuItem27.Name = "Link2ToolStripMenuItem27"
+        Me.Link2ToolStripMenuItem27.Size = New System.Drawing.Size(116, 22)
+        Me.Link2ToolStripMenuItem27.Text = "Link2"
         '
         'CapsuleToolStripMenuItem
         '
@@ -1298,7 +1298,7 @@ Partial Class Form1
         'CrescentToolStripMenuItem
         '
         Me.CrescentToolStripMenuItem.BackColor = System.Drawing.Color.Black
-        Me.CrescentToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Link1ToolStripMenuItem13, Me.Link1ToolStripMenuItem22})
+        Me.CrescentToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.Link1ToolStripMenuItem13, Me.Link2ToolStripMenuItem31})
         Me.CrescentToolStripMenuItem.ForeColor = System.Drawing.Color.Pink
         Me.CrescentToolStripMenuItem.Name = "CrescentToolStripMenuItem"
         Me.CrescentToolStripMenuItem.Size = New System.Drawing.Size(148, 22)
@@ -1312,11 +1312,11 @@ Partial Class Form1
         Me.Link1ToolStripMenuItem13.Size = New System.Drawing.Size(116, 22)
         Me.Link1ToolStripMenuItem13.Text = "Link1"
         '
-        'Link1ToolStripMenuItem22
+        'Link2ToolStripMenuItem31
         '
-        Me.Link1ToolStripMenuItem22.Name = "Link1ToolStripMenuItem22"
-        Me.Link1ToolStripMenuItem22.Size = New System.Drawing.Size(116, 22)
-        Me.Link1ToolStripMenuItem22.Text = "Link2"
+        Me.Link2ToolStripMenuItem31.Name = "Link2ToolStripMenuItem31"
+        Me.Link2ToolStripMenuItem31.Size = New System.Drawing.Size(116, 22)
+        Me.Link2ToolStripMenuItem31.Text = "Link2"
         '
         'MikaNakashimaToolStripMenuItem
         '
@@ -1345,7 +1345,7 @@ Partial Class Form1
         'YUIToolStripMenuItem
         '
         Me.YUIToolStripMenuItem.BackColor = System.Drawing.SystemColors.ControlText
-        Me.YUIToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HolidaysInTheSunToolStripMenuItem, Me.ILovedYesterdayToolStripMenuItem, Me.TomorrowsWayToolStripMenuItem, Me.FromMeToYouToolStripMenuItem})
+        Me.YUIToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.HolidaysInTheSunToolStripMenuItem, Me.ILovedYesterdayToolStripMenuItem, Me.CantBuyMyLoveToolStripMenuItem, Me.FromMeToYouToolStripMenuItem})
         Me.YUIToolStripMenuItem.ForeColor = System.Drawing.Color.Pink
         Me.YUIToolStripMenuItem.Name = "YUIToolStripMenuItem"
         Me.YUIToolStripMenuItem.Size = New System.Drawing.Size(196, 22)
@@ -1381,14 +1381,14 @@ Partial Class Form1
         Me.PremiumLink1ToolStripMenuItem8.Size = New System.Drawing.Size(178, 22)
         Me.PremiumLink1ToolStripMenuItem8.Text = "Premium Link1"
         '
-        'TomorrowsWayToolStripMenuItem
+        'CantBuyMyLoveToolStripMenuItem
         '
-        Me.TomorrowsWayToolStripMenuItem.BackColor = System.Drawing.Color.Black
-        Me.TomorrowsWayToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PremiumLink1ToolStripMenuItem7})
-        Me.TomorrowsWayToolStripMenuItem.ForeColor = System.Drawing.Color.Pink
-        Me.TomorrowsWayToolStripMenuItem.Name = "TomorrowsWayToolStripMenuItem"
-        Me.TomorrowsWayToolStripMenuItem.Size = New System.Drawing.Size(227, 22)
-        Me.TomorrowsWayToolStripMenuItem.Text = "Can't Buy My Love"
+        Me.CantBuyMyLoveToolStripMenuItem.BackColor = System.Drawing.Color.Black
+        Me.CantBuyMyLoveToolStripMenuItem.DropDownItems.AddRange(New System.Windows.Forms.ToolStripItem() {Me.PremiumLink1ToolStripMenuItem7})
+        Me.CantBuyMyLoveToolStripMenuItem.ForeColor = System.Drawing.Color.Pink
+        Me.CantBuyMyLoveToolStripMenuItem.Name = "CantBuyMyLoveToolStripMenuItem"
+        Me.CantBuyMyLoveToolStripMenuItem.Size = New System.Drawing.Size(227, 22)
+        Me.CantBuyMyLoveToolStripMenuItem.Text = "Can't Buy My Love"
         '
         'PremiumLink1ToolStripMenuItem7
         '

@@ -10,14 +10,14 @@ Partial Public Class Form1
     Friend WithEvents PictureBox6 As System.Windows.Forms.PictureBox
     Friend WithEvents HolidaysInTheSunToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PremiumLink1ToolStripMenuItem6 As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents TomorrowsWayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents CantBuyMyLoveToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PremiumLink1ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ILovedYesterdayToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PremiumLink1ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents GuttaRainbowsToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents PremiumLink1ToolStripMenuItem9 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents ReflectionEternalToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
-    Friend WithEvents Link1ToolStripMenuItem7 As System.Windows.Forms.ToolStripMenuItem
+    Friend WithEvents RevolutionsPerMinuteToolStripMenuItem As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Link1ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Link2ToolStripMenuItem8 As System.Windows.Forms.ToolStripMenuItem
     Friend WithEvents Link1ToolStripMenuItem26 As System.Windows.Forms.ToolStripMenuItem

@@ -22,9 +22,9 @@ Public Class PlayerTests
             Assert.Equal(50, program.Run(Function() My.Forms.Form1.ProgressBar2.Value))
             Assert.False(program.Run(Function() My.Forms.Form1.ProgressBar2.Visible))
 
-            ' JPop menu: Zwei, Pretty Queen, Link1, served by a handler under a Link2 name.
+            ' JPop menu: Zwei, Pretty Queen, Link2.
             program.Run(Sub() My.Forms.Form1.ProgressBar2.Value = 0)
-            program.Run(Sub() My.Forms.Form1.Link1ToolStripMenuItem21.PerformClick())
+            program.Run(Sub() My.Forms.Form1.Link2ToolStripMenuItem27.PerformClick())
             Assert.Equal("Zwei_-_Pretty_Queen", program.Run(Function() My.Forms.Form1.AxWindowsMediaPlayer1.currentMedia.getItemInfo("Title")))
             Assert.Equal(50, program.Run(Function() My.Forms.Form1.ProgressBar2.Value))
         End Using
