@@ -85,15 +85,11 @@ Partial Public Class Form1
         AxWindowsMediaPlayer1.URL = "http://www.upload-mp3.com/files/288671_yu1w7/Vinnie_Paz_-_Season_Of_The_Assassin_%282010%29.m3u"
     End Sub
 
-    ''' <summary>
-    ''' The handler name does not match the control it serves. The Handles clause is authoritative:
-    ''' this one runs for ToolStripMenuItem11.
-    ''' </summary>
-    Private Sub Link2ToolStripMenuItem7_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem11.Click
+    Private Sub ToolStripMenuItem11_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem11.Click
         AxWindowsMediaPlayer1.URL = "http://www.upload-mp3.com/files/267491_7qycy/Haze_-_Once_Upon_A_Time_In_London_%282007%29.m3u"
     End Sub
 
-    Private Sub Link2ToolStripMenuItem8_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem15.Click
+    Private Sub ToolStripMenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem15.Click
         AxWindowsMediaPlayer1.URL = "http://www.upload-mp3.com/files/277184_lg0il/Da_Circle_-_360_Deal_%282011%29.m3u"
     End Sub
 
@@ -119,7 +115,7 @@ Partial Public Class Form1
         AxWindowsMediaPlayer1.URL = "http://www.upload-mp3.com/files/290770_tpvzp/Immortal_Technique_Volume%20_II_%282003%29.m3u"
     End Sub
 
-    Private Sub ToolStripButton3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
+    Private Sub Button5_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button5.Click
         Form6.Show()
     End Sub
 
@@ -127,35 +123,31 @@ Partial Public Class Form1
         AboutBox1.Show()
     End Sub
 
-    ''' <summary>
-    ''' The Link2 names here are served by Link1 items through their Handles clauses. Rename or
-    ''' rewire by the clause, not by the method name.
-    ''' </summary>
-    Private Sub Link2ToolStripMenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Link2ToolStripMenuItem27.Click
+    Private Sub Link2ToolStripMenuItem27_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Link2ToolStripMenuItem27.Click
         AxWindowsMediaPlayer1.URL = "http://www.upload-mp3.com/files/291762_hztxf/Zwei_-_Pretty_Queen.m3u"
     End Sub
 
-    Private Sub Link2ToolStripMenuItem17_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Link2ToolStripMenuItem28.Click
+    Private Sub Link2ToolStripMenuItem28_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Link2ToolStripMenuItem28.Click
         AxWindowsMediaPlayer1.URL = "http://www.upload-mp3.com/files/291763_ytjvc/Zwei_-_Z_%28Zeta%29.m3u"
     End Sub
 
-    Private Sub Link2ToolStripMenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Link2ToolStripMenuItem29.Click
+    Private Sub Link2ToolStripMenuItem29_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Link2ToolStripMenuItem29.Click
         AxWindowsMediaPlayer1.URL = "http://www.upload-mp3.com/files/291760_dicco/Zwei_-_Distance.m3u"
     End Sub
 
-    Private Sub Link2ToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Link2ToolStripMenuItem30.Click
+    Private Sub Link2ToolStripMenuItem30_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Link2ToolStripMenuItem30.Click
         AxWindowsMediaPlayer1.URL = "http://www.upload-mp3.com/files/291761_1oxun/Zwei_-_Koyubi_No_Paradox.m3u"
     End Sub
 
-    Private Sub Link2ToolStripMenuItem23_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Link1ToolStripMenuItem14.Click
+    Private Sub Link1ToolStripMenuItem14_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Link1ToolStripMenuItem14.Click
         AxWindowsMediaPlayer1.URL = "http://www.upload-mp3.com/files/291823_riybq/Ayumi%20Hamasaki_-_My_Story%5BUM%5D.m3u"
     End Sub
 
-    Private Sub Link2ToolStripMenuItem24_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Link1ToolStripMenuItem15.Click
+    Private Sub Link1ToolStripMenuItem15_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Link1ToolStripMenuItem15.Click
         AxWindowsMediaPlayer1.URL = "http://www.upload-mp3.com/files/291821_desnw/Ayumi%20Hamasaki_-_Crossroad%20%5BUM%5D.m3u"
     End Sub
 
-    Private Sub Link2ToolStripMenuItem25_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Link1ToolStripMenuItem16.Click
+    Private Sub Link1ToolStripMenuItem16_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Link1ToolStripMenuItem16.Click
         AxWindowsMediaPlayer1.URL = "http://www.upload-mp3.com/files/291822_xgdov/Ayumi%20Hamasaki_-_Love_Songs%5BUM%5D.m3u"
     End Sub
 

@@ -100,7 +100,7 @@ Partial Public Class Form1
 
     End Sub
 
-    Private Sub PictureBox2_MouseDown(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseDown
+    Private Sub CloseBox_MouseDown(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseDown
         ' This is the close box: X 463 to 498 and Y 16 to 35. The three MouseDown handlers on
         ' PictureBox1 test separate rectangles, so one press fires at most one action, whatever
         ' order the handlers run in.
@@ -110,19 +110,19 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub PictureBox5_Mouseclick(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseClick
+    Private Sub CloseBox_MouseClick(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseClick
         Dim target As New Rectangle(463, 16, 36, 20)
         If target.Contains(e.X, e.Y) Then
             PictureBox2.Visible.Equals(True)
         End If
     End Sub
 
-    Private Sub PictureBox2_Paint(sender As Object, e As PaintEventArgs) Handles PictureBox1.Paint
+    Private Sub CloseBox_Paint(sender As Object, e As PaintEventArgs) Handles PictureBox1.Paint
         Dim target As New Rectangle(463, 16, 36, 20)
 
     End Sub
 
-    Private Sub PictureBox3_MouseDown(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseDown
+    Private Sub MinimizeBox_MouseDown(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseDown
         ' This is the minimize box: X 423 to 458. It sits between the title strip and the close
         ' box, and the three ranges must stay apart.
         Dim target As New Rectangle(423, 16, 36, 20)
@@ -130,12 +130,12 @@ Partial Public Class Form1
             Me.WindowState = FormWindowState.Minimized
         End If
     End Sub
-    Private Sub PictureBox3_Paint(sender As Object, e As PaintEventArgs) Handles PictureBox1.Paint
+    Private Sub MinimizeBox_Paint(sender As Object, e As PaintEventArgs) Handles PictureBox1.Paint
         Dim target As New Rectangle(423, 16, 36, 20)
 
     End Sub
 
-    Private Sub PictureBox4_MouseDown(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseDown
+    Private Sub TitleStrip_MouseDown(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseDown
         ' This is the title strip in PictureBox1 coordinates: X 39 to 416 and Y 16 to 35, since
         ' Contains excludes the right and bottom edges. It ends before the minimize box at 423, so
         ' no click can both drag and minimize.
@@ -155,13 +155,13 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub PictureBox4_MouseUp(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseUp
+    Private Sub TitleStrip_MouseUp(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseUp
         ' drag is cleared on every release, even one that started outside the title strip.
         ' MouseMove therefore only moves the form while a drag begun in the strip is held.
         drag = False
     End Sub
 
-    Private Sub PictureBox4_MouseMove(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseMove
+    Private Sub TitleStrip_MouseMove(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseMove
         If drag Then
             ' This keeps the grab point under the cursor. Continuing the example, a cursor at X
             ' 200 puts Left at 150.
@@ -170,7 +170,7 @@ Partial Public Class Form1
         End If
     End Sub
 
-    Private Sub PictureBox5_MouseDown(sender As Object, e As MouseEventArgs) Handles PictureBox3.MouseDown
+    Private Sub PictureBox3_MouseDown(sender As Object, e As MouseEventArgs) Handles PictureBox3.MouseDown
 
         ' PictureBox3 drags from anywhere on it, with no hit test. It shares drag, mousex and
         ' mousey with the title strip, so releasing over either control ends the move.
@@ -179,18 +179,18 @@ Partial Public Class Form1
         mousey = Cursor.Position.Y - Me.Top
     End Sub
 
-    Private Sub PictureBox5_MouseUp(sender As Object, e As MouseEventArgs) Handles PictureBox3.MouseUp
+    Private Sub PictureBox3_MouseUp(sender As Object, e As MouseEventArgs) Handles PictureBox3.MouseUp
         drag = False
     End Sub
 
-    Private Sub PictureBox5_MouseMove(sender As Object, e As MouseEventArgs) Handles PictureBox3.MouseMove
+    Private Sub PictureBox3_MouseMove(sender As Object, e As MouseEventArgs) Handles PictureBox3.MouseMove
         If drag Then
             Me.Top = Cursor.Position.Y - mousey
             Me.Left = Cursor.Position.X - mousex
         End If
     End Sub
 
-    Private Sub PictureBox4_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseDoubleClick
+    Private Sub TitleStrip_MouseDoubleClick(sender As Object, e As MouseEventArgs) Handles PictureBox1.MouseDoubleClick
         Dim target As New Rectangle(39, 16, 378, 20)
         ' Double-clicking the title strip minimizes the window, the same as the minimize box.
         If target.Contains(e.X, e.Y) Then
@@ -198,7 +198,7 @@ Partial Public Class Form1
 
         End If
     End Sub
-    Private Sub PictureBox4_Paint(sender As Object, e As PaintEventArgs) Handles PictureBox1.Paint
+    Private Sub TitleStrip_Paint(sender As Object, e As PaintEventArgs) Handles PictureBox1.Paint
         Dim target As New Rectangle(39, 16, 378, 20)
     End Sub
 
@@ -212,7 +212,7 @@ Partial Public Class Form1
         Me.Visible.Equals(True)
     End Sub
 
-    Private Sub PictureBox5_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
+    Private Sub PictureBox2_Click(sender As Object, e As EventArgs) Handles PictureBox2.Click
         ' Clicking PictureBox2 closes the form directly, without any hit test.
         Me.Close()
     End Sub
@@ -225,7 +225,7 @@ Partial Public Class Form1
         PictureBox2.Visible = True
     End Sub
 
-    Private Sub PictureBox1_Click_1(sender As Object, e As EventArgs) Handles PictureBox1.Click
+    Private Sub PictureBox1_Click(sender As Object, e As EventArgs) Handles PictureBox1.Click
 
     End Sub
 
@@ -247,15 +247,15 @@ Partial Public Class Form1
         AxWindowsMediaPlayer1.URL = "http://www.upload-mp3.com/files/293970_2uocf/Ayumi%20Hamasaki%20-%20Secret%5BFD%5D.m3u"
     End Sub
 
-    Private Sub Link2ToolStripMenuItem15_Click_1(sender As Object, e As EventArgs) Handles Link2ToolStripMenuItem15.Click
+    Private Sub Link2ToolStripMenuItem15_Click(sender As Object, e As EventArgs) Handles Link2ToolStripMenuItem15.Click
         AxWindowsMediaPlayer1.URL = "http://www.upload-mp3.com/files/293969_lze51/Ayumi%20Hamasaki%20-%20Rock%20n%5C%27%20Roll%20Circus%5BFD%5D.m3u"
     End Sub
 
-    Private Sub Link2ToolStripMenuItem18_Click_1(sender As Object, e As EventArgs) Handles Link2ToolStripMenuItem18.Click
+    Private Sub Link2ToolStripMenuItem18_Click(sender As Object, e As EventArgs) Handles Link2ToolStripMenuItem18.Click
         AxWindowsMediaPlayer1.URL = "http://www.upload-mp3.com/files/293968_evx1x/Ayumi%20Hamasaki%20-%20Next%20Level%5BFD%5D.m3u"
     End Sub
 
-    Private Sub Link2ToolStripMenuItem17_Click_1(sender As Object, e As EventArgs) Handles Link2ToolStripMenuItem17.Click
+    Private Sub Link2ToolStripMenuItem17_Click(sender As Object, e As EventArgs) Handles Link2ToolStripMenuItem17.Click
         AxWindowsMediaPlayer1.URL = "http://www.upload-mp3.com/files/293967_psrv1/Ayumi%20Hamasaki%20-%20Love%20Songs%5BFD%5D.m3u"
     End Sub
 
@@ -263,7 +263,7 @@ Partial Public Class Form1
         AxWindowsMediaPlayer1.URL = "http://www.upload-mp3.com/files/293966_1f4hg/Ayumi%20Hamasaki%20-%20Guilty%5BFD%5D.m3u"
     End Sub
 
-    Private Sub Link2ToolStripMenuItem14_Click_1(sender As Object, e As EventArgs) Handles Link2ToolStripMenuItem14.Click
+    Private Sub Link2ToolStripMenuItem14_Click(sender As Object, e As EventArgs) Handles Link2ToolStripMenuItem14.Click
         AxWindowsMediaPlayer1.URL = "http://www.upload-mp3.com/files/293965_kogwh/Ayumi%20Hamasaki%20-%20A%20Complete%20Singles%5BFD%5D.m3u"
     End Sub
 
@@ -271,7 +271,7 @@ Partial Public Class Form1
         AxWindowsMediaPlayer1.URL = "http://www.upload-mp3.com/files/293964_srhog/Ayumi%20Hamasaki%20-%20%28miss%29understood%5BFD%5D.m3u"
     End Sub
 
-    Private Sub Link2ToolStripMenuItem16_Click_1(sender As Object, e As EventArgs) Handles Link2ToolStripMenuItem16.Click
+    Private Sub Link2ToolStripMenuItem16_Click(sender As Object, e As EventArgs) Handles Link2ToolStripMenuItem16.Click
         AxWindowsMediaPlayer1.URL = "http://www.upload-mp3.com/files/293983_bdic2/Ayumi%20Hamasaki%20-%20Crossroads%5BFD%5D.m3u"
     End Sub
 
@@ -358,11 +358,11 @@ Partial Public Class Form1
         AxWindowsMediaPlayer1.URL = "http://www.upload-mp3.com/files/290005_dsfcu/Koda_Kumi_-_Dejavu_%282011%29%20%5BPS%5D.m3u"
     End Sub
 
-    Private Sub Link2ToolStripMenuItem24_Click_1(sender As Object, e As EventArgs) Handles Link2ToolStripMenuItem24.Click
+    Private Sub Link2ToolStripMenuItem24_Click(sender As Object, e As EventArgs) Handles Link2ToolStripMenuItem24.Click
         AxWindowsMediaPlayer1.URL = "http://www.upload-mp3.com/files/274539_bjowq/Koda_Kumi_-_Dejavu_%282011%29.m3u"
     End Sub
 
-    Private Sub Link2ToolStripMenuItem25_Click_1(sender As Object, e As EventArgs) Handles Link2ToolStripMenuItem25.Click
+    Private Sub Link2ToolStripMenuItem25_Click(sender As Object, e As EventArgs) Handles Link2ToolStripMenuItem25.Click
         AxWindowsMediaPlayer1.URL = "http://www.upload-mp3.com/files/256855_ejmvt/Koda_Kumi_-_UNIVERSE_%282010%29.m3u"
     End Sub
 
@@ -430,7 +430,7 @@ Partial Public Class Form1
         AxWindowsMediaPlayer1.URL = "http://k002.kiwi6.com/hotlink/4f0rn8t62p/reflection_eternal_revolutions_per_minute_fd.m3u"
     End Sub
 
-    Private Sub Link2ToolStripMenuItem8_Click_1(sender As Object, e As EventArgs) Handles Link2ToolStripMenuItem8.Click
+    Private Sub Link2ToolStripMenuItem8_Click(sender As Object, e As EventArgs) Handles Link2ToolStripMenuItem8.Click
         ' This entry is an .asx playlist rather than .m3u. The player control reads both formats
         ' through the same URL property.
         AxWindowsMediaPlayer1.URL = "http://www.upload-mp3.com/files/290767_opsz9/Reflection_Eternal_-_Revolution_Per_Minute_%282010%29.asx"
@@ -444,7 +444,7 @@ Partial Public Class Form1
         AxWindowsMediaPlayer1.URL = "http://k002.kiwi6.com/hotlink/pe2i29u5g5/haze_once_upon_a_time_in_london_fd.m3u"
     End Sub
 
-    Private Sub Link1ToolStripMenuItem22_Click(sender As Object, e As EventArgs) Handles Link2ToolStripMenuItem31.Click
+    Private Sub Link2ToolStripMenuItem31_Click(sender As Object, e As EventArgs) Handles Link2ToolStripMenuItem31.Click
         AxWindowsMediaPlayer1.URL = "http://k002.kiwi6.com/hotlink/91gri3dvg9/gackt_tsuki_no_uta_um.m3u"
     End Sub
 
