@@ -167,24 +167,10 @@ Partial Public Class Form1
     Private Sub AxWindowsMediaPlayer1_MediaChange(ByVal sender As Object, ByVal e As AxWMPLib._WMPOCXEvents_MediaChangeEvent) Handles AxWindowsMediaPlayer1.MediaChange
 
 
-        Dim isVisible As Boolean
-
         ' Stopping here ends the looping intro as soon as streamed media takes over.
         My.Computer.Audio.Stop()
 
-        Dim check = True
-
-        If check = True Then
-
-            isVisible = TextBox1.Visible
-            isVisible.Equals(True)
-
-        End If
-
-        isVisible = TextBox1.Visible
-
-
-        If isVisible = True Then
+        If TextBox1.Visible = True Then
 
 
             ' The title is read only while TextBox1 is visible. A hidden box keeps the previous
@@ -193,9 +179,7 @@ Partial Public Class Form1
 
         End If
 
-        isVisible = TextBox1.Visible
-
-        If isVisible = True Then
+        If TextBox1.Visible = True Then
 
             ' Timer1 is started only when the title box is visible, in the same condition as the
             ' title update.
@@ -213,10 +197,6 @@ Partial Public Class Form1
             ProgressBar2.Visible = True
         End If
 
-        isVisible = ProgressBar2.Visible
-        isVisible.Equals(True)
-
-
         With ProgressBar2
 
             .Minimum = 0
@@ -228,7 +208,7 @@ Partial Public Class Form1
         ' The loop steps i through 0, 5, …, 50, which is 11 steps. With 35 ms each, the UI thread
         ' is held for about 385 ms on every media change. The animation runs even when the bar is
         ' hidden.
-        For i = 0 To 50 Step 5
+        For i = ProgressBar2.Minimum To ProgressBar2.Maximum Step ProgressBar2.Step
 
 
 
@@ -237,9 +217,8 @@ Partial Public Class Form1
 
         Next i
 
-        ' The loop always ends with Value at 50, so the bar is always hidden here. Changing
-        ' Maximum or the loop bounds without changing this check would leave it on screen.
-        If (ProgressBar2.Value = 50) Then
+        ' The loop always ends with Value at Maximum, so the bar is always hidden here.
+        If (ProgressBar2.Value = ProgressBar2.Maximum) Then
             ProgressBar2.Visible = False
         End If
 
@@ -250,20 +229,7 @@ Partial Public Class Form1
     ''' media is loaded.
     ''' </summary>
     Private Sub TextBox1_TextChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles TextBox1.TextChanged
-        Dim check = True
-        Dim isVisible As Boolean
-
-
-        If check = True Then
-
-            isVisible = TextBox1.Visible
-            isVisible.Equals(True)
-
-        End If
-
-        check = True
-
-        If check = True AndAlso AxWindowsMediaPlayer1.currentMedia IsNot Nothing Then
+        If AxWindowsMediaPlayer1.currentMedia IsNot Nothing Then
 
 
             ' Control.Text raises TextChanged only when the value actually differs. Writing back

@@ -44,7 +44,7 @@ Partial Public Class Form1
         Button5.Visible = True
         ToolStripButton5.Visible = True
         PictureBox3.Visible = False
-        If (Me.ToolStripButton4.Visible = True) = 100 Then
+        If ToolStripButton4.Visible = True Then
             ProgressBar2.Visible = False
         End If
     End Sub
@@ -147,10 +147,6 @@ Partial Public Class Form1
             ' mousex is 50.
             mousex = Cursor.Position.X - Me.Left
             mousey = Cursor.Position.Y - Me.Top
-            Dim I As Object
-            Dim j As Object
-            I = mousex
-            j = mousey
         Else
         End If
     End Sub
@@ -302,11 +298,10 @@ Partial Public Class Form1
     Private Sub Timer2_Tick(sender As Object, e As EventArgs) Handles Timer2.Tick
             ' This ends both timers, so the title stays hidden until Button3 starts Timer1 again.
             TextBox1.Visible = False
-            Timer2.Enabled.Equals(False)
             If TextBox1.Visible = False Then
                 Timer2.Stop()
             End If
-            If Timer2.Enabled.Equals(False) Then
+            If Timer2.Enabled = False Then
                 Timer1.Stop()
             End If
 
